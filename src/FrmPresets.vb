@@ -1,0 +1,43 @@
+Imports Telerik.WinControls.UI.Data
+Imports Telerik.WinControls.UI
+
+Public Class FrmPresets
+
+    Private Sub FrmPresets_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Read()
+        DisplayPresets()
+    End Sub
+
+    Private Sub DisplayPresets()
+        lstPresets.Items.Clear()
+
+        For Each Preset In Presets.Presets
+            lstPresets.Items.Add(Preset.name)
+        Next
+    End Sub
+
+    Private Sub lstPresets_SelectedIndexChanged(sender As Object, e As PositionChangedEventArgs) Handles lstPresets.SelectedIndexChanged
+        ' With nothing selected the index is -1 and there is no SelectedItem to read.
+        If lstPresets.SelectedIndex < 0 Then Exit Sub
+        ClearPreset()
+
+        ' Matched by displayed name, so presets sharing a name always show the first one; First
+        ' throws if no name matches.
+        Dim sgl = (From p In Presets.Presets
+                  Where p.name = lstPresets.SelectedItem.Text
+                  Select p).First
+
+        txtPresetName.Text = sgl.name
+        txtX.Text = sgl.preset.x
+        txtY.Text = sgl.preset.y
+        txtZ.Text = sgl.preset.z
+
+    End Sub
+
+    Private Sub ClearPreset()
+        txtPresetName.Text = ""
+        txtX.Text = ""
+        txtY.Text = ""
+        txtZ.Text = ""
+    End Sub
+End Class
