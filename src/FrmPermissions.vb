@@ -63,7 +63,7 @@ Public Class FrmPermissions
     ''' and the list views must be bound before the Display methods set check states on their items.
     ''' </summary>
     Private Sub FrmPermissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Read()
+        modPermissions.Read()
 
         PopulatePermList()
 
@@ -170,8 +170,8 @@ Public Class FrmPermissions
 
         ' Each change is written immediately and Perms is read again before the list is rebuilt
         ' from it.
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
 
         DisplaySystemRanks()
 
@@ -189,8 +189,8 @@ Public Class FrmPermissions
         End If
         Perms.SystemRanks.RemoveAt(currentSystemRank)
 
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
 
         DisplaySystemRanks()
 
@@ -246,8 +246,8 @@ Public Class FrmPermissions
 
         Perms.SystemRanks(currentSystemRank) = tempSystemRank
 
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
     End Sub
 
     'USER RANKS
@@ -319,8 +319,8 @@ Public Class FrmPermissions
 
         Perms.UserRanks.Add(newUserRank)
 
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
 
         DisplayUserRanks()
 
@@ -342,8 +342,8 @@ Public Class FrmPermissions
                                  MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Exclamation) = DialogResult.OK Then
             Perms.UserRanks.RemoveAt(currentUserRank)
 
-            Write()
-            Read()
+            modPermissions.Write()
+            modPermissions.Read()
 
             DisplayUserRanks()
 
@@ -400,8 +400,8 @@ Public Class FrmPermissions
 
         Perms.UserRanks(currentUserRank) = tempUserRank
 
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
 
     End Sub
 
@@ -460,8 +460,8 @@ Public Class FrmPermissions
 
         Perms.CommandGroups.Add(newCommandGroup)
 
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
 
         DisplayCommandGroups()
 
@@ -480,8 +480,8 @@ Public Class FrmPermissions
                               MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Exclamation) = DialogResult.OK Then
 
             Perms.CommandGroups.RemoveAt(currentCommandGroup)
-            Write()
-            Read()
+            modPermissions.Write()
+            modPermissions.Read()
 
             DisplayCommandGroups()
 
@@ -527,8 +527,8 @@ Public Class FrmPermissions
 
         Perms.CommandGroups(currentCommandGroup) = tempCommandGroup
 
-        Write()
-        Read()
+        modPermissions.Write()
+        modPermissions.Read()
     End Sub
 
     ''' <summary>

@@ -4,7 +4,7 @@ Imports Telerik.WinControls.UI
 Public Class FrmPresets
 
     Private Sub FrmPresets_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Read()
+        modPresets.Read()
         DisplayPresets()
     End Sub
 

@@ -4,7 +4,7 @@ Imports Telerik.WinControls.UI.Data
 Public Class frmBackup
     Private Sub frmBackup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Reloads config settings from disk
-        Read()
+        modConfig.Read()
 
         ' Populate the form with loaded config settings
         DisplaySettings()
@@ -68,7 +68,7 @@ Public Class frmBackup
         Config.Backup.KeepAmount = nudBackupKeepMax.Value
         Config.Backup.LastBackup = lblLastBackupTime.Text
 
-        Write()
+        modConfig.Write()
     End Sub
 #End Region
 

@@ -5,7 +5,7 @@ Public Class frmMain
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Created before Read() so Config.Backup is not Nothing when Enabled is checked below.
         Config.Backup = New Backup_
-        Read() 'Reads config file in read modConfig module
+        modConfig.Read() 'Reads config file in read modConfig module
 
         ' The theme is loaded before any dialog is shown, so the EULA and install dialogs use it
         ' too.
@@ -171,7 +171,7 @@ Public Class frmMain
     Private Sub swQueryServer_ValueChanged(sender As Object, e As EventArgs) Handles swQueryServer.ValueChanged
         Config.QueryServerOnStartup = swQueryServer.Value
         tmrQueryServer.Enabled = Config.QueryServerOnStartup
-        Write()
+        modConfig.Write()
     End Sub
 
     Private Sub mnuMainSTNAUpdates_Click(sender As Object, e As EventArgs) Handles mnuMainSTNAUpdates.Click

@@ -615,7 +615,7 @@ Module modServer
             ' then leaves Players as Nothing and the timer in its current state. A Nothing result
             ' without an exception turns the timer off. A returned collection turns it on only
             ' when QueryServerOnStartup is set.
-            Players = GetPlayers(ServerConfig.Connection.ServerIP, CUShort(ServerConfig.Connection.QueryPort))
+            Players = QM.GetPlayers(ServerConfig.Connection.ServerIP, CUShort(ServerConfig.Connection.QueryPort))
             If IsNothing(Players) Then 'disable the query on server startup timer if it is running!
                 frmMain.tmrQueryServer.Enabled = False
             Else
