@@ -57,7 +57,7 @@ Public Class frmNews
         Try
 
             ' create the web request for the RSS feed
-            Dim DESTINATION As String = "https://steamcommunity.com/games/" & QM.AppID & "/rss/"
+            Dim DESTINATION As String = My.Settings.NewsFeedUrl & QM.AppID & "/rss/"
             Dim objRequest As System.Net.WebRequest = System.Net.WebRequest.Create(DESTINATION)
             Dim objResponse As System.Net.WebResponse = objRequest.GetResponse
 

@@ -36,7 +36,7 @@ Module modServer
         Application.DoEvents()
 
         ' FileName and WorkingDirectory are built by plain concatenation, so the folder must end
-        ' in a backslash. For example, "C:\SteamCMD" becomes "C:\SteamCMD\SteamCMD.exe".
+        ' in a backslash. For example, "C:\SteamCMD" becomes "C:\SteamCMD\steamcmd.exe".
         If SteamCMDPath.EndsWith("\") = False Then SteamCMDPath = SteamCMDPath & "\"
 
         Dim proc As New Process
@@ -62,7 +62,7 @@ Module modServer
         ' +force_install_dir "C:\CYREZA Server" +login anonymous +app_update "1502300" validate +quit
         Dim SteamCMDCommand = "+force_install_dir """ & serverPath & """ +login anonymous +app_update """ & UpdateVersion & """ validate +quit"
 
-        proc.StartInfo.FileName = SteamCMDPath & "SteamCMD.exe"
+        proc.StartInfo.FileName = SteamCMDPath & "steamcmd.exe"
         proc.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
         proc.StartInfo.WorkingDirectory = SteamCMDPath
         proc.StartInfo.Arguments = SteamCMDCommand
@@ -82,7 +82,7 @@ Module modServer
             proc.Dispose()
             GameLog("Completed Survive the Nights Install", False, Nothing)
         Catch ex As Exception
-            ' Any failure from Start onward, including a missing SteamCMD.exe, is logged and
+            ' Any failure from Start onward, including a missing steamcmd.exe, is logged and
             ' reported as False.
             GameLog("Error beginning Survive the Nights Install/Update", False, Nothing)
             LogException(ex)

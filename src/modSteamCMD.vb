@@ -17,7 +17,7 @@ Module modSteamCMD
         End If
 
         Using client As New WebClient()
-            client.DownloadFile("https://steamcdn-a.akamaihd.net/client/installer/steamcmd.zip", Path.GetTempPath() & "\steamcmd.zip")
+            client.DownloadFile(My.Settings.SteamCMDDownloadUrl, Path.GetTempPath() & "\steamcmd.zip")
         End Using
 
         ' The check after the download catches a missing file before Install tries to open it.
@@ -58,7 +58,7 @@ Module modSteamCMD
             ' on, so True does not mean that run has ended.
             exeCommand.Arguments = "+quit"
             exeCommand.WorkingDirectory = installFolder
-            exeCommand.FileName = "steamcmd.exe"
+            exeCommand.FileName = installFolder & "\steamcmd.exe"
             System.Diagnostics.Process.Start(exeCommand)
         End If
 

@@ -1,0 +1,43 @@
+' Stand-in for Valve's SteamCMD, which is not rebuilt. Run with "+quit" alone it has no setup to
+' finish and exits. Run with +force_install_dir "<folder>" and +app_update "<app>[ -beta <branch>]"
+' it copies the game server stand-in that lies beside it into that folder and writes the app's
+' manifest naming the branch.
+
+Module Program
+
+    Function Main(args As String()) As Integer
+        Dim installFolder As String = Nothing
+        Dim app As String = Nothing
+        For i = 0 To args.Length - 2
+            If args(i) = "+force_install_dir" Then installFolder = args(i + 1)
+            If args(i) = "+app_update" Then app = args(i + 1)
+        Next
+        If app Is Nothing Then Return 0
+        If installFolder Is Nothing Then
+            Console.Error.WriteLine("ERROR! +app_update needs +force_install_dir.")
+            Return 1
+        End If
+
+        Dim parts = app.Split(" "c)
+        Dim branch = If(parts.Length >= 3 AndAlso parts(1) = "-beta", parts(2), "public")
+        Dim server = Path.Combine(installFolder, "CYREZA_Dedicated_Server.exe")
+        Directory.CreateDirectory(Path.Combine(installFolder, "steamapps"))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CYREZA_Dedicated_Server.exe"), server, True)
+        ' A zip keeps no file modes, so the server is made executable again.
+        Diagnostics.Process.Start("chmod", $"+x ""{server}""").WaitForExit()
+        File.WriteAllText(Path.Combine(installFolder, "steamapps", $"appmanifest_{parts(0)}.acf"),
+$"""AppState""
+{{
+	""appid""		""{parts(0)}""
+	""installdir""		""{installFolder}""
+	""UserConfig""
+	{{
+		""BetaKey""		""{branch}""
+	}}
+}}
+")
+        Console.WriteLine($"Success! App '{parts(0)}' fully installed.")
+        Return 0
+    End Function
+
+End Module
