@@ -316,6 +316,7 @@ Public Class FrmPermissions
         newUserRank.Rank = "New Rank Name"
         newUserRank.ChatPrefix = "[newPrefix]"
         newUserRank.PrefixColour = "blue"
+        newUserRank.Permissions = New List(Of String)
 
         Perms.UserRanks.Add(newUserRank)
 
@@ -457,6 +458,7 @@ Public Class FrmPermissions
 
         Dim newCommandGroup As New CommandGroup_
         newCommandGroup.GroupName = "New Group Name"
+        newCommandGroup.Permissions = New List(Of String)
 
         Perms.CommandGroups.Add(newCommandGroup)
 
