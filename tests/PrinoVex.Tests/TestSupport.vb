@@ -84,10 +84,11 @@ Friend Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Clicks the entry of a list view that shows text, as a user would.
+    ''' Scrolls to the entry of a list view that shows text and clicks it, as a user would.
     ''' </summary>
     Friend Sub ClickItem(list As Telerik.WinControls.UI.RadListView, text As String)
         Dim index = Enumerable.Range(0, list.Items.Count).First(Function(i) list.Items(i).ToString() = text)
+        list.TopIndex = index
         Dim bounds = list.GetItemRectangle(index)
         Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic)
         onMouseDown.Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, bounds.Left + 40, bounds.Top + bounds.Height \ 2, 0)})

@@ -1,0 +1,75 @@
+Imports PrinoVex.modConfig
+Imports PrinoVex.modPermissions
+
+Public Class AccessTests
+
+    Private Const PermissionsJson As String = "{
+  ""SystemRanks"": [
+    { ""Index_DontChange"": -2, ""Name_DontChange"": ""Admin"", ""ChatPrefix"": ""[Admin]"", ""PrefixColour"": ""red"" },
+    { ""Index_DontChange"": -1, ""Name_DontChange"": ""Moderator"", ""ChatPrefix"": ""[Mod]"", ""PrefixColour"": ""blue"" }
+  ],
+  ""UserRanks"": [ { ""Index"": 0, ""Rank"": ""Player"", ""ChatPrefix"": ""[Player]"", ""PrefixColour"": ""white"", ""Permissions"": [ ""Tell"" ] } ],
+  ""CommandGroups"": [ { ""GroupName"": ""Teleport"", ""Permissions"": [ ""TpPresets"" ] } ]
+}"
+
+    Private Shared Function InstallFolderWith(file As String, json As String) As String
+        Dim folder = NewFolder()
+        Directory.CreateDirectory(Path.Combine(folder, "Config"))
+        IO.File.WriteAllText(Path.Combine(folder, "Config", file), json)
+        Config.InstallFolder = folder
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub PresetViewerShowsTheChosenPreset()
+        InstallFolderWith("TpPresets.json", "{ ""Presets"": [
+            { ""name"": ""Spawn"", ""preset"": { ""x"": 1.5, ""y"": 2, ""z"": -3 } },
+            { ""name"": ""Harbour"", ""preset"": { ""x"": -310, ""y"": 4.5, ""z"": 902.75 } } ] }")
+
+        Using viewer As New FrmPresets()
+            viewer.Show()
+            Assert.Equal({"Spawn", "Harbour"}, Enumerable.Range(0, viewer.lstPresets.Items.Count).Select(Function(i) viewer.lstPresets.Items(i).Text))
+
+            viewer.lstPresets.SelectedIndex = 1
+            Assert.Equal({"Harbour", "-310", "4.5", "902.75"}, {viewer.txtPresetName.Text, viewer.txtX.Text, viewer.txtY.Text, viewer.txtZ.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewUserRankAndItsTickedPermissionAreSavedOnLeavingIt()
+        InstallFolderWith("UserPermissions.json", PermissionsJson)
+
+        Using editor As New FrmPermissions()
+            editor.Show()
+            editor.btnUserRanksNew.PerformClick()
+            editor.lstUserRanks.SelectedIndex = 1
+            ClickItem(editor.lstvUserPerms, "Kick")
+            editor.lstUserRanks.SelectedIndex = 0
+        End Using
+
+        Assert.True(modPermissions.Read())
+        Assert.Equal({"Player", "New Rank Name"}, Perms.UserRanks.Select(Function(r) r.Rank))
+        Assert.Equal({"Kick"}, Perms.UserRanks(1).Permissions)
+        Assert.Equal({"Tell"}, Perms.UserRanks(0).Permissions)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultSystemRanksAndTheOnlyUserRankAreNotDeleted()
+        InstallFolderWith("UserPermissions.json", PermissionsJson)
+        Dim captions As New List(Of String)
+
+        Using editor As New FrmPermissions()
+            editor.Show()
+            AnswerMessageBox(DialogResult.OK, captions)
+            editor.btnSystemRanksDelete.PerformClick()
+            AnswerMessageBox(DialogResult.OK, captions)
+            editor.btnUserRanksDelete.PerformClick()
+        End Using
+
+        Assert.Equal({"Delete System Rank", "Delete User Rank"}, captions)
+        Assert.True(modPermissions.Read())
+        Assert.Equal(2, Perms.SystemRanks.Count)
+        Assert.Single(Perms.UserRanks)
+    End Sub
+
+End Class
