@@ -31,7 +31,7 @@ Friend Module TestSupport
     End Function
 
     Friend Function RepositoryFile(ParamArray parts As String()) As String
-        Dim folder = Path.GetDirectoryName(GetType(TestSupport).Assembly.Location)
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(folder, "stubs"))
             folder = Path.GetDirectoryName(folder)
         Loop
@@ -74,6 +74,24 @@ Friend Module TestSupport
                        f.DialogResult = result
                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Clicks the button of a command bar's tool strip that is named name.
+    ''' </summary>
+    Friend Sub ClickCommand(bar As Telerik.WinControls.UI.RadCommandBar, name As String)
+        bar.Controls.OfType(Of ToolStrip)().SelectMany(Function(strip) strip.Items.Cast(Of ToolStripItem)()).First(Function(item) item.Name = name).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Waits up to ten seconds for condition to hold.
+    ''' </summary>
+    Friend Function Eventually(condition As Func(Of Boolean)) As Boolean
+        For attempt = 1 To 50
+            If condition() Then Return True
+            Threading.Thread.Sleep(200)
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' Puts the game server stand-in into folder, as SteamCMD would.
