@@ -314,6 +314,7 @@ Module modServer
 
                         'Fortifications
                         Case "FORTIFICATIONSTARTINGSTRENGTH"
+                            ServerConfig.Fortifications.StartingStrength = CInt(ConfrontedValue)
 
                         'Misc
                         Case "ELECTRICITYSHUTOFF"
@@ -587,6 +588,8 @@ Module modServer
             NewConfig.Add("serverPort=" & ServerConfig.Connection.ServerPort)
             NewConfig.Add("showInPublicLobby=" & ServerConfig.Connection.ShowInPublicLobby)
             NewConfig.Add("queryPort=" & ServerConfig.Connection.QueryPort)
+            NewConfig.Add("worldName=" & ServerConfig.Connection.WorldName)
+            NewConfig.Add("serverOwner=""" & ServerConfig.Connection.ServerOwner & """")
 
             'any unknown configs ...
             NewConfig.Add("")
