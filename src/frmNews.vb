@@ -40,10 +40,8 @@ Public Class frmNews
         Dim Prepend As String = "<html><head><style>a:visited { text-decoration: none; }; a:hover { color: #FFFFFF; text-decoration: none; }; a:link { color: #80BABF; text-decoration: none; }; body { color: #E9EAEB; font-size: 16px; font-family: ""Motiva Sans"",Arial,Helvetica,sans-serif;}</style></head><body style=""background-color:#363840;"">"
         Dim Postpend As String = "</body></html>"
 
-        wbCENews.DocumentText = Nothing
-        wbCENews.Document.OpenNew(True)
-        wbCENews.Document.Write(Prepend & News.Item(lstTitles.SelectedIndex).Desc & Postpend)
-        wbCENews.Refresh()
+        ' Set as DocumentText: under Mono the browser has no engine and so no Document to write to.
+        wbCENews.DocumentText = Prepend & News.Item(lstTitles.SelectedIndex).Desc & Postpend
     End Sub
 
     Private Sub ListNews()
