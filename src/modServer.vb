@@ -35,8 +35,9 @@ Module modServer
 
         Application.DoEvents()
 
-        ' FileName and WorkingDirectory are built by plain concatenation, so the folder must end
-        ' in a backslash. For example, "C:\SteamCMD" becomes "C:\SteamCMD\steamcmd.exe".
+        ' FileName is built by plain concatenation, so the folder must end in a backslash. For
+        ' example, "C:\SteamCMD" becomes "C:\SteamCMD\steamcmd.exe". The working directory drops
+        ' that backslash again, as Mono cannot change into a folder named with one.
         If SteamCMDPath.EndsWith("\") = False Then SteamCMDPath = SteamCMDPath & "\"
 
         Dim proc As New Process
@@ -64,7 +65,7 @@ Module modServer
 
         proc.StartInfo.FileName = SteamCMDPath & "steamcmd.exe"
         proc.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
-        proc.StartInfo.WorkingDirectory = SteamCMDPath
+        proc.StartInfo.WorkingDirectory = SteamCMDPath.TrimEnd("\"c)
         proc.StartInfo.Arguments = SteamCMDCommand
         proc.StartInfo.RedirectStandardOutput = False
         proc.StartInfo.RedirectStandardError = False

@@ -22,7 +22,9 @@ Module Program
         Dim branch = If(parts.Length >= 3 AndAlso parts(1) = "-beta", parts(2), "public")
         Dim server = Path.Combine(installFolder, "CYREZA_Dedicated_Server.exe")
         Directory.CreateDirectory(Path.Combine(installFolder, "steamapps"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CYREZA_Dedicated_Server.exe"), server, True)
+        ' Mono may have been given this program's path with backslashes.
+        Dim ownFolder = Path.GetDirectoryName(Environment.GetCommandLineArgs()(0).Replace("\"c, "/"c))
+        File.Copy(Path.Combine(ownFolder, "CYREZA_Dedicated_Server.exe"), server, True)
         ' A zip keeps no file modes, so the server is made executable again.
         Diagnostics.Process.Start("chmod", $"+x ""{server}""").WaitForExit()
         File.WriteAllText(Path.Combine(installFolder, "steamapps", $"appmanifest_{parts(0)}.acf"),
