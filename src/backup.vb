@@ -52,7 +52,7 @@ Module Backup
 
             GameLog("Unable to begin backup, invalid 'Destination Folder'.")
             returnVal.Add("success", CStr(False))
-            returnVal.Add("error_message", "Unable to begin backup, invalid invalid 'Destination Folder'.")
+            returnVal.Add("error_message", "Unable to begin backup, invalid 'Destination Folder'.")
 
             Return returnVal
 
@@ -67,6 +67,7 @@ Module Backup
 
                     ' we're backing up to zip files
                     Dim files = New DirectoryInfo(modConfig.Config.Backup.OutputPath).GetFiles("*.zip") _
+                                    .Where(Function(x) x.Name.StartsWith(ServerConfig.Connection.ServerName)) _
                                     .OrderBy(Function(x) x.CreationTime)
                     Dim counter = 0
                     For Each file In files
