@@ -35,6 +35,7 @@ Public Class ServerTests
                 Assert.Equal({2, 24}, {GSI.ServerInfo.Players, GSI.ServerInfo.MaxPlayers})
             Finally
                 server.Kill()
+                server.WaitForExit()
             End Try
         End Using
     End Sub

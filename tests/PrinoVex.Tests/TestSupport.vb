@@ -87,7 +87,12 @@ Friend Module TestSupport
     ''' </summary>
     Friend Function Eventually(condition As Func(Of Boolean)) As Boolean
         For attempt = 1 To 50
-            If condition() Then Return True
+            Try
+                If condition() Then Return True
+            Catch ex As InvalidOperationException
+                ' Under Mono, reading the name of a process that exits while modUtils lists the
+                ' processes throws; the next look sees it gone.
+            End Try
             Threading.Thread.Sleep(200)
         Next
         Return False
@@ -146,4 +151,9 @@ Public Class WebStandIn
         server.Kill()
         server.Dispose()
     End Sub
+End Class
+
+<CollectionDefinition("web")>
+Public Class WebCollection
+    Implements ICollectionFixture(Of WebStandIn)
 End Class

@@ -1,0 +1,52 @@
+Imports System.IO.Compression
+Imports System.Threading.Tasks
+Imports PrinoVex.modConfig
+Imports PrinoVex.modServer
+
+Public Class BackupTests
+
+    <Fact>
+    Public Async Function BackupZipsConfigAndDatabaseAndKeepsTheNewestOfThatServer() As Task
+        Dim folder = NewFolder()
+        Dim install = Path.Combine(folder, "server")
+        Directory.CreateDirectory(Path.Combine(install, "Config"))
+        File.WriteAllText(Path.Combine(install, "Config", "ServerConfig.txt"), "serverName=""NightWatch""")
+        File.WriteAllText(Path.Combine(install, ".cyreza-server.db"), "")
+        Dim output = Path.Combine(folder, "backups")
+        Directory.CreateDirectory(output)
+        For Each name In {"NightWatch_20260101000000", "NightWatch_20260102000000", "NightWatch_20260103000000", "Harbour_20250101000000"}
+            File.WriteAllText(Path.Combine(output, name & ".zip"), "")
+            Threading.Thread.Sleep(20)
+        Next
+        modConfig.Read()
+        Config.InstallFolder = install
+        Config.Backup.OutputPath = output
+        Config.Backup.Compression = True
+        Config.Backup.DeleteOld = True
+        Config.Backup.KeepAmount = 2
+        ServerConfig.Connection.ServerName = "NightWatch"
+
+        Dim result = Await Backup.Start()
+
+        Assert.Equal("True", result("success"))
+        Dim zips = Directory.GetFiles(output, "NightWatch_*.zip").OrderBy(Function(f) f).ToArray()
+        Assert.Equal(2, zips.Length)
+        Assert.True(File.Exists(Path.Combine(output, "Harbour_20250101000000.zip")))
+        Using zip = ZipFile.OpenRead(zips.Last())
+            Assert.Equal({".cyreza-server.db", "Config/ServerConfig.txt"}, zip.Entries.Select(Function(e) e.FullName.Replace("\", "/")).OrderBy(Function(n) n))
+        End Using
+    End Function
+
+    <Fact>
+    Public Async Function BackupFailsWithoutItsDestinationFolder() As Task
+        Dim folder = NewFolder()
+        modConfig.Read()
+        Config.Backup.OutputPath = Path.Combine(folder, "missing")
+
+        Dim result = Await Backup.Start()
+
+        Assert.Equal("False", result("success"))
+        Assert.Equal("Unable to begin backup, invalid 'Destination Folder'.", result("error_message"))
+    End Function
+
+End Class
