@@ -263,6 +263,7 @@ Partial Class FrmServerSettings
         'cbarSettingsSave
         '
         Me.cbarSettingsSave.DisplayName = "Save"
+        Me.cbarSettingsSave.DrawText = True
         Me.cbarSettingsSave.Name = "cbarSettingsSave"
         Me.cbarSettingsSave.Text = "Save"
         Me.cbarSettingsSave.ToolTipText = "Save the server settings"
@@ -270,6 +271,7 @@ Partial Class FrmServerSettings
         'cbarSettingsReload
         '
         Me.cbarSettingsReload.DisplayName = "Reload"
+        Me.cbarSettingsReload.DrawText = True
         Me.cbarSettingsReload.Name = "cbarSettingsReload"
         Me.cbarSettingsReload.Text = "Reload"
         Me.cbarSettingsReload.ToolTipText = "Reload the server settings from the file"
@@ -445,7 +447,7 @@ Partial Class FrmServerSettings
         'pvpTimeAndWeather
         '
         Me.pvpTimeAndWeather.Name = "pvpTimeAndWeather"
-        Me.pvpTimeAndWeather.Text = "Time && Weather"
+        Me.pvpTimeAndWeather.Text = "Time & Weather"
         '
         'chkProgressTime
         '

@@ -124,8 +124,20 @@ Namespace Telerik.WinControls.UI
         Inherits RadCommandBarBaseItem
 
         Public Sub New()
-            MyBase.New(New ToolStripButton() With {.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText})
+            MyBase.New(New ToolStripButton() With {.DisplayStyle = ToolStripItemDisplayStyle.Image})
         End Sub
+
+        ''' <summary>
+        ''' Like the real button, it shows only its image unless DrawText is set.
+        ''' </summary>
+        Public Property DrawText As Boolean
+            Get
+                Return StripItem.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+            End Get
+            Set(value As Boolean)
+                StripItem.DisplayStyle = If(value, ToolStripItemDisplayStyle.ImageAndText, ToolStripItemDisplayStyle.Image)
+            End Set
+        End Property
 
         Public Property BorderColor As Color
         Public Property BorderColor2 As Color
