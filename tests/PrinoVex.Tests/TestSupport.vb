@@ -18,8 +18,13 @@ Friend Module TestSupport
         Dim folder = Path.Combine(Path.GetTempPath(), "prinovex-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
+        ' The previous test's folder goes, with the copies of the server stand-in it may hold.
+        If lastFolder IsNot Nothing Then Directory.Delete(lastFolder, True)
+        lastFolder = folder
         Return folder
     End Function
+
+    Private lastFolder As String
 
     ''' <summary>
     ''' The program's settings as on a first start, with the EULA not agreed to.
