@@ -45,16 +45,10 @@ Public Class InstallTests
         Assert.True(modServer.Install(install, False, "STABLE", Nothing))
         Assert.Contains("""public""", File.ReadAllText(manifest))
 
-        Using server = Process.Start(New ProcessStartInfo(Path.Combine(install, "CYREZA_Dedicated_Server.exe")) With {
-                                         .WorkingDirectory = install, .UseShellExecute = False})
-            Try
-                Assert.True(Eventually(Function() modUtils.IsRunning()))
-                Assert.False(modServer.Install(install, False, "STABLE", Nothing))
-            Finally
-                server.Kill()
-                server.WaitForExit()
-            End Try
-        End Using
+        WhileServerRuns(install, "", Sub()
+                                         Assert.True(Eventually(Function() modUtils.IsRunning()))
+                                         Assert.False(modServer.Install(install, False, "STABLE", Nothing))
+                                     End Sub)
     End Sub
 
 End Class

@@ -21,23 +21,17 @@ Public Class ServerTests
         Dim port = FreePort()
         Dim folder = InstalledServer(port)
         File.WriteAllLines(Path.Combine(folder, "players.txt"), {"Ana,12,90", "Bo,3,30.5"})
-        Using server = Process.Start(New ProcessStartInfo(Path.Combine(folder, "CYREZA_Dedicated_Server.exe"), "-mc 24") With {
-                                         .WorkingDirectory = folder, .UseShellExecute = False})
-            Try
-                ReadINIFile()
-                Assert.True(Eventually(Function() QM.GetServerInfo("127.0.0.1", CUShort(port)) IsNot Nothing))
+        WhileServerRuns(folder, "-mc 24", Sub()
+                                              ReadINIFile()
+                                              Assert.True(Eventually(Function() QM.GetServerInfo("127.0.0.1", CUShort(port)) IsNot Nothing))
 
-                QueryServer()
-                Assert.Equal({"Ana", "Bo"}, GSI.Players.Select(Function(p) p.Name))
-                Assert.Equal({12, 3}, GSI.Players.Select(Function(p) p.Info.Score))
-                Assert.Equal(TimeSpan.FromSeconds(30.5), GSI.Players(1).Info.Time)
-                Assert.Equal({"Night Watch", "Pine Valley"}, {GSI.ServerInfo.Name, GSI.ServerInfo.Map})
-                Assert.Equal({2, 24}, {GSI.ServerInfo.Players, GSI.ServerInfo.MaxPlayers})
-            Finally
-                server.Kill()
-                server.WaitForExit()
-            End Try
-        End Using
+                                              QueryServer()
+                                              Assert.Equal({"Ana", "Bo"}, GSI.Players.Select(Function(p) p.Name))
+                                              Assert.Equal({12, 3}, GSI.Players.Select(Function(p) p.Info.Score))
+                                              Assert.Equal(TimeSpan.FromSeconds(30.5), GSI.Players(1).Info.Time)
+                                              Assert.Equal({"Night Watch", "Pine Valley"}, {GSI.ServerInfo.Name, GSI.ServerInfo.Map})
+                                              Assert.Equal({2, 24}, {GSI.ServerInfo.Players, GSI.ServerInfo.MaxPlayers})
+                                          End Sub)
     End Sub
 
     <Fact>

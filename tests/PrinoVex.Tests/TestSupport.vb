@@ -112,6 +112,21 @@ Friend Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Runs the game server stand-in installed in folder while test runs, then ends it.
+    ''' </summary>
+    Friend Sub WhileServerRuns(folder As String, arguments As String, test As Action)
+        Using server = Process.Start(New ProcessStartInfo(Path.Combine(folder, "CYREZA_Dedicated_Server.exe"), arguments) With {
+                                         .WorkingDirectory = folder, .UseShellExecute = False})
+            Try
+                test()
+            Finally
+                server.Kill()
+                server.WaitForExit()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Scrolls to the entry of a list view that shows text and clicks it, as a user would.
     ''' </summary>
     Friend Sub ClickItem(list As Telerik.WinControls.UI.RadListView, text As String)
