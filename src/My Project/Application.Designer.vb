@@ -1,7 +1,6 @@
 Namespace My
 
-    ' The application framework starts the program: frmMain is the main form, and My.Settings is
-    ' saved when the program ends.
+    ' The application framework starts the program with frmMain as its main form.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
@@ -9,7 +8,6 @@ Namespace My
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
-            Me.SaveMySettingsOnExit = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 

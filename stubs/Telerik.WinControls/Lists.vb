@@ -86,12 +86,6 @@ Namespace Telerik.WinControls.UI
                 Return list.Count
             End Get
         End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As RadListDataItem
-            Get
-                Return DirectCast(list(index), RadListDataItem)
-            End Get
-        End Property
     End Class
 
     Public Class RootRadElement

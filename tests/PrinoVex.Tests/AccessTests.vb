@@ -28,7 +28,7 @@ Public Class AccessTests
 
         Using viewer As New FrmPresets()
             viewer.Show()
-            Assert.Equal({"Spawn", "Harbour"}, Enumerable.Range(0, viewer.lstPresets.Items.Count).Select(Function(i) viewer.lstPresets.Items(i).Text))
+            Assert.Equal({"Spawn", "Harbour"}, DirectCast(viewer.lstPresets, ListBox).Items.Cast(Of Object)().Select(Function(item) item.ToString()))
 
             viewer.lstPresets.SelectedIndex = 1
             Assert.Equal({"Harbour", "-310", "4.5", "902.75"}, {viewer.txtPresetName.Text, viewer.txtX.Text, viewer.txtY.Text, viewer.txtZ.Text})

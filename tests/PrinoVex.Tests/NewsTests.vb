@@ -10,7 +10,7 @@ Public Class NewsTests
         Using news As New frmNews()
             news.Show()
             Assert.Equal({"Dedicated server update 1.0.1", "Community event this weekend", "Known issue: vehicle alarms"},
-                         Enumerable.Range(0, news.lstTitles.Items.Count).Select(Function(i) news.lstTitles.Items(i).Text))
+                         DirectCast(news.lstTitles, ListBox).Items.Cast(Of Object)().Select(Function(item) item.ToString()))
 
             news.lstTitles.SelectedIndex = 1
             Assert.Equal("Published on Fri, 11 Dec 2026 18:30:00 +0000, by Community manager", news.lblPublishInfo.Text)
