@@ -108,7 +108,7 @@ Public Class frmBackup
         ofdMain.MultiSelect = False
         If txtBackupDestinationPath.Text <> "" Then ofdMain.InitialDirectory = txtBackupDestinationPath.Text
         If ofdMain.ShowDialog = DialogResult.OK Then
-            Config.Backup.OutputPath = ofdMain.FileName
+            txtBackupDestinationPath.Text = ofdMain.FileName
             SaveSettings()
             DisplaySettings()
         End If
