@@ -8,9 +8,9 @@ Module Backup
 
     Friend Sub ConfigTimer()
 
-        ' Detach from the current instance before replacing it, so the old timer can no longer
-        ' raise BeginBackup.
-        RemoveHandler tmrBackup.Elapsed, AddressOf BeginBackup
+        ' Stop the current instance before replacing it, so the old timer can no longer raise
+        ' BeginBackup.
+        tmrBackup.Stop()
 
         ' Interval is in minutes and the timer takes milliseconds; 30 minutes gives 30 * 60 * 1000
         ' = 1,800,000.

@@ -49,4 +49,18 @@ Public Class BackupTests
         Assert.Equal("Unable to begin backup, invalid 'Destination Folder'.", result("error_message"))
     End Function
 
+    <Fact>
+    Public Sub ReplacingTheBackupTimerStopsTheOldOne()
+        NewFolder()
+        modConfig.Read()
+        Backup.ConfigTimer()
+        Dim replaced = Backup.tmrBackup
+        replaced.Start()
+
+        Backup.ConfigTimer()
+
+        Assert.False(replaced.Enabled)
+        Assert.NotSame(replaced, Backup.tmrBackup)
+    End Sub
+
 End Class
