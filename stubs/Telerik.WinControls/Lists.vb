@@ -63,8 +63,10 @@ Namespace Telerik.WinControls.UI
 
     Public Class RadListDataItemCollection
         Private ReadOnly list As IList
+        Private ReadOnly owner As RadListControl
 
-        Friend Sub New(list As IList)
+        Friend Sub New(owner As RadListControl, list As IList)
+            Me.owner = owner
             Me.list = list
         End Sub
 
@@ -77,8 +79,12 @@ Namespace Telerik.WinControls.UI
             list.Add(item)
         End Sub
 
+        ''' <summary>
+        ''' Leaves the list with nothing selected, announced as a move to -1.
+        ''' </summary>
         Public Sub Clear()
             list.Clear()
+            owner.ShowSelection()
         End Sub
 
         Public ReadOnly Property Count As Integer
@@ -108,7 +114,7 @@ Namespace Telerik.WinControls.UI
 
         Public Sub New()
             IntegralHeight = False
-            Items = New RadListDataItemCollection(MyBase.Items)
+            Items = New RadListDataItemCollection(Me, MyBase.Items)
         End Sub
 
         Public Shadows ReadOnly Property Items As RadListDataItemCollection
@@ -148,6 +154,14 @@ Namespace Telerik.WinControls.UI
             shownIndex = target
             MyBase.OnSelectedIndexChanged(e)
             RaiseEvent SelectedIndexChanged(Me, New PositionChangedEventArgs(target))
+        End Sub
+
+        ''' <summary>
+        ''' Announces the entry the list now has selected, if it is not the one shown; ListBox
+        ''' raises no change when its items are cleared.
+        ''' </summary>
+        Friend Sub ShowSelection()
+            OnSelectedIndexChanged(EventArgs.Empty)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

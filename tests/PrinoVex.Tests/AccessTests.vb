@@ -42,6 +42,7 @@ Public Class AccessTests
         Using editor As New FrmPermissions()
             editor.Show()
             editor.btnUserRanksNew.PerformClick()
+            Assert.Equal({"0", "Player", "[Player]"}, {editor.txtUserRankIndex.Text, editor.txtUserRankName.Text, editor.txtUserRankChatPrefix.Text})
             editor.lstUserRanks.SelectedIndex = 1
             ClickItem(editor.lstvUserPerms, "Kick")
             editor.lstUserRanks.SelectedIndex = 0
