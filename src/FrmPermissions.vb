@@ -51,10 +51,9 @@ Public Class FrmPermissions
     Dim currentCommandGroup As Integer
 
     ''' <summary>
-    ''' Set just before a selection change made in code after a delete. The user-rank and
-    ''' command-group SelectedIndexChanging handlers clear it and skip one save. Otherwise the text
-    ''' boxes, which still hold the deleted entry, would be saved over the entry that moved into its
-    ''' index.
+    ''' Set just before a selection change made in code after a delete. The SelectedIndexChanging
+    ''' handlers clear it and skip one save. Otherwise the text boxes, which still hold the deleted
+    ''' entry, would be saved over the entry that moved into its index.
     ''' </summary>
     Dim skipSave As Boolean = False
 
@@ -161,11 +160,6 @@ Public Class FrmPermissions
         newSystemRank.ChatPrefix = "[newPrefix]"
         newSystemRank.PrefixColour = "blue"
 
-        txtSystemRankIndex.Text = lstSystemRanks.Items.Count
-        txtSystemRankName.Text = "New Rank Name"
-        txtSystemRankChatPrefix.Text = "[newPrefix]"
-        cmbSystemRankPrefixColor.Text = "blue"
-
         Perms.SystemRanks.Add(newSystemRank)
 
         ' Each change is written immediately and Perms is read again before the list is rebuilt
@@ -192,20 +186,25 @@ Public Class FrmPermissions
         modPermissions.Write()
         modPermissions.Read()
 
+        ' DisplaySystemRanks makes the move, so the flag is set before it.
+        skipSave = True
         DisplaySystemRanks()
 
         currentSystemRank = 0
-        skipSave = True
         lstSystemRanks.SelectedIndex = 0
 
     End Sub
 
     ''' <summary>
     ''' This runs before the index moves, so currentSystemRank and the text boxes still describe the
-    ''' rank being left. Edits are saved on leaving a rank. If validation fails, the edits are
-    ''' dropped without a message.
+    ''' rank being left. Edits are saved on leaving a rank, unless skipSave is set after a delete.
+    ''' If validation fails, the edits are dropped without a message.
     ''' </summary>
     Private Sub lstSystemRanks_SelectedIndexChanging(sender As Object, e As Telerik.WinControls.UI.Data.PositionChangingCancelEventArgs) Handles lstSystemRanks.SelectedIndexChanging
+        If skipSave Then
+            skipSave = False
+            Exit Sub
+        End If
 
         If ValidateSystemRank() = True Then
             SaveSystemRank()

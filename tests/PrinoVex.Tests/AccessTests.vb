@@ -73,4 +73,24 @@ Public Class AccessTests
         Assert.Single(Perms.UserRanks)
     End Sub
 
+    <Fact>
+    Public Sub NewSystemRankKeepsTheDefaultsAndDeletingItShowsAdmin()
+        InstallFolderWith("UserPermissions.json", PermissionsJson)
+
+        Using editor As New FrmPermissions()
+            editor.Show()
+            editor.lstSystemRanks.SelectedIndex = 1
+            editor.btnSystemRanksNew.PerformClick()
+            Assert.Equal({"2", "New Rank Name"}, {editor.txtSystemRankIndex.Text, editor.txtSystemRankName.Text})
+            Assert.True(modPermissions.Read())
+            Assert.Equal({"[Admin]", "[Mod]", "[newPrefix]"}, Perms.SystemRanks.Select(Function(r) r.ChatPrefix))
+
+            editor.btnSystemRanksDelete.PerformClick()
+            Assert.Equal("Admin", editor.txtSystemRankName.Text)
+        End Using
+
+        Assert.True(modPermissions.Read())
+        Assert.Equal({"Admin", "Moderator"}, Perms.SystemRanks.Select(Function(r) r.Name_DontChange))
+    End Sub
+
 End Class
