@@ -103,7 +103,7 @@ Module Backup
 
                     ' we're backing up to folders
                     Dim folders = New DirectoryInfo(modConfig.Config.Backup.OutputPath) _
-                                      .GetDirectories(GSI.ServerInfo.Name & "*") _
+                                      .GetDirectories(ServerConfig.Connection.ServerName & "*") _
                                       .OrderBy(Function(x) x.CreationTime)
                     Dim counter = 0
                     For Each folder In folders

@@ -7,24 +7,7 @@ Public Class BackupTests
 
     <Fact>
     Public Async Function BackupZipsConfigAndDatabaseAndKeepsTheNewestOfThatServer() As Task
-        Dim folder = NewFolder()
-        Dim install = Path.Combine(folder, "server")
-        Directory.CreateDirectory(Path.Combine(install, "Config"))
-        File.WriteAllText(Path.Combine(install, "Config", "ServerConfig.txt"), "serverName=""NightWatch""")
-        File.WriteAllText(Path.Combine(install, ".cyreza-server.db"), "")
-        Dim output = Path.Combine(folder, "backups")
-        Directory.CreateDirectory(output)
-        For Each name In {"NightWatch_20260101000000", "NightWatch_20260102000000", "NightWatch_20260103000000", "Harbour_20250101000000"}
-            File.WriteAllText(Path.Combine(output, name & ".zip"), "")
-            Threading.Thread.Sleep(20)
-        Next
-        modConfig.Read()
-        Config.InstallFolder = install
-        Config.Backup.OutputPath = output
-        Config.Backup.Compression = True
-        Config.Backup.DeleteOld = True
-        Config.Backup.KeepAmount = 2
-        ServerConfig.Connection.ServerName = "NightWatch"
+        Dim output = ServerWithOldBackups(True, Sub(name) File.WriteAllText(name & ".zip", ""))
 
         Dim result = Await Backup.Start()
 
@@ -35,6 +18,45 @@ Public Class BackupTests
         Using zip = ZipFile.OpenRead(zips.Last())
             Assert.Equal({".cyreza-server.db", "Config/ServerConfig.txt"}, zip.Entries.Select(Function(e) e.FullName.Replace("\", "/")).OrderBy(Function(n) n))
         End Using
+    End Function
+
+    <Fact>
+    Public Async Function BackupToFoldersBeforeAnyQueryKeepsTheNewestOfThatServer() As Task
+        Dim output = ServerWithOldBackups(False, Sub(name) Directory.CreateDirectory(name))
+        GSI.ServerInfo = Nothing
+
+        Dim result = Await Backup.Start()
+
+        Assert.Equal("True", result("success"))
+        Dim folders = Directory.GetDirectories(output, "NightWatch_*").OrderBy(Function(f) f).ToArray()
+        Assert.Equal({"NightWatch_20260103000000", Path.GetFileName(folders.Last())}, folders.Select(Function(f) Path.GetFileName(f)))
+        Assert.True(Directory.Exists(Path.Combine(output, "Harbour_20250101000000")))
+        Assert.True(File.Exists(Path.Combine(folders.Last(), "Config", "ServerConfig.txt")))
+        Assert.True(File.Exists(Path.Combine(folders.Last(), ".cyreza-server.db")))
+    End Function
+
+    ' An installed server named NightWatch with three old backups of its own and one of another
+    ' server, set to keep two; returns the backup folder.
+    Private Function ServerWithOldBackups(compress As Boolean, makeBackup As Action(Of String)) As String
+        Dim folder = NewFolder()
+        Dim install = Path.Combine(folder, "server")
+        Directory.CreateDirectory(Path.Combine(install, "Config"))
+        File.WriteAllText(Path.Combine(install, "Config", "ServerConfig.txt"), "serverName=""NightWatch""")
+        File.WriteAllText(Path.Combine(install, ".cyreza-server.db"), "")
+        Dim output = Path.Combine(folder, "backups")
+        Directory.CreateDirectory(output)
+        For Each name In {"NightWatch_20260101000000", "NightWatch_20260102000000", "NightWatch_20260103000000", "Harbour_20250101000000"}
+            makeBackup(Path.Combine(output, name))
+            Threading.Thread.Sleep(20)
+        Next
+        modConfig.Read()
+        Config.InstallFolder = install
+        Config.Backup.OutputPath = output
+        Config.Backup.Compression = compress
+        Config.Backup.DeleteOld = True
+        Config.Backup.KeepAmount = 2
+        ServerConfig.Connection.ServerName = "NightWatch"
+        Return output
     End Function
 
     <Fact>
