@@ -13,6 +13,11 @@ Imports Telerik.WinControls.UI
 ''' </summary>
 Public Class FrmServerSettings
     ''' <summary>
+    ''' Set each time Load has read the config file, so that a close before that saves nothing over
+    ''' it.
+    ''' </summary>
+    Dim configRead As Boolean = False
+    ''' <summary>
     ''' InitializeComponent must run before any control is touched, because it creates every control
     ''' that the handlers use.
     ''' </summary>
@@ -30,8 +35,11 @@ Public Class FrmServerSettings
         ' element, and this line would then fail on a null reference.
         bsPageView.ItemContainer.ItemLayout.BackColor = Color.FromArgb(58, 102, 150)
         'Read the Config INI File
+        configRead = False
         If Not ReadINIFile() Then
             Me.Close()
+        Else
+            configRead = True
         End If
         'Display the config
         DisplayConfig()
@@ -380,11 +388,11 @@ Public Class FrmServerSettings
     End Sub
 
     ''' <summary>
-    ''' Saves on every close, including closes where nothing was changed and the close requested
-    ''' from Load. Each save shows its result message box before the window goes away.
+    ''' Saves on every close once the config file has been read, including closes where nothing was
+    ''' changed. Each save shows its result message box before the window goes away.
     ''' </summary>
     Private Sub FrmServerSettings_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
-        SaveSettingsINI()
+        If configRead Then SaveSettingsINI()
     End Sub
 
 End Class

@@ -45,6 +45,20 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ServerSettingsWithoutTheFileCloseAndWriteNone()
+        Config.InstallFolder = NewFolder()
+        Dim captions As New List(Of String)
+
+        AnswerMessageBox(DialogResult.OK, captions)
+        Using settings As New FrmServerSettings()
+            settings.Show()
+        End Using
+
+        Assert.Equal({"Reading Server Config"}, captions)
+        Assert.False(File.Exists(Path.Combine(Config.InstallFolder, "Config", "ServerConfig.txt")))
+    End Sub
+
+    <Fact>
     Public Sub BackupSettingsShowTheSavedOnesAndSaveChangesOnClosing()
         NewFolder()
         modConfig.Read()
