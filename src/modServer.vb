@@ -132,13 +132,12 @@ Module modServer
             ' The check runs on the raw line, so "///" section headers are skipped as well. A
             ' comment with leading spaces is parsed as a setting.
             If Not ConfigLine.StartsWith("//") Then
-                If Not ConfigLine = "" Then
+                ' A line with no "=", like an empty one, holds no setting and is skipped.
+                If ConfigLine.Contains("=") Then
                     ConfriontedName = ConfigLine.Split("=")(0).Trim
                     ConfrontNameLine = ConfigLine.Split("=")(0).ToUpper.Trim
-                    ' Index 1 is only the text between the first and second "=", so "a=b=c" stores
-                    ' "b". A line with no "=" gives a one-element array and this index throws.
-                    ' ReadINIFile has no Try, so that exception goes to the caller.
-                    ConfrontedValue = ConfigLine.Split("=")(1).Trim
+                    ' Everything after the first "=" is the value, so "a=b=c" stores "b=c".
+                    ConfrontedValue = ConfigLine.Substring(ConfigLine.IndexOf("="c) + 1).Trim
                     ' The CBool, CInt and CShort conversions below throw on text they cannot
                     ' parse. CShort also throws outside -32768 to 32767. One bad value therefore
                     ' ends the read partway, with the fields before it already assigned.

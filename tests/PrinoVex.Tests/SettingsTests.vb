@@ -39,9 +39,15 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub ServerConfigLineWithoutEqualsEndsTheRead()
-        ServerConfigFile("serverName=""Night Watch""", "no equals sign here", "queryPort=27016")
-        Assert.Throws(Of IndexOutOfRangeException)(Function() ReadINIFile())
+    Public Sub ServerConfigLinesWithoutEqualsAreSkippedAndValuesKeepTheirEquals()
+        Dim file = ServerConfigFile("serverName=""Night Watch""", "no equals sign here", "welcomeMessage=""Rules: pvp=off""", "queryPort=27016")
+        Assert.True(ReadINIFile())
+        Assert.Equal({"Rules: pvp=off", "27016"}, {ServerConfig.Multiplayer.WelcomeMessage, ServerConfig.Connection.QueryPort})
+
+        Assert.True(WriteINIFile())
+        Dim saved = IO.File.ReadAllLines(file)
+        Assert.Contains("welcomeMessage=""Rules: pvp=off""", saved)
+        Assert.DoesNotContain(saved, Function(line) line.StartsWith("no equals"))
     End Sub
 
     <Fact>
