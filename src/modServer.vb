@@ -59,9 +59,10 @@ Module modServer
             UpdateVersion = "1502300 -beta experimental"
         End If
 
-        ' The install folder is quoted so that a path with spaces stays one argument, e.g.
-        ' +force_install_dir "C:\CYREZA Server" +login anonymous +app_update "1502300" validate +quit
-        Dim SteamCMDCommand = "+force_install_dir """ & serverPath & """ +login anonymous +app_update """ & UpdateVersion & """ validate +quit"
+        ' The install folder is quoted so that a path with spaces stays one argument. The app id and
+        ' the beta flag stay separate arguments, e.g.
+        ' +force_install_dir "C:\CYREZA Server" +login anonymous +app_update 1502300 -beta experimental validate +quit
+        Dim SteamCMDCommand = "+force_install_dir """ & serverPath & """ +login anonymous +app_update " & UpdateVersion & " validate +quit"
 
         proc.StartInfo.FileName = SteamCMDPath & "steamcmd.exe"
         proc.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
