@@ -67,6 +67,12 @@ Module modConfig
 
         Catch ex As Exception
             Call LogException(ex)
+            ' The file was not written, so Read did not run: the live string fields are decoded
+            ' here instead, keeping the values in memory.
+            Config.InstallFolder = JsonConvert.DeserializeObject(Config.InstallFolder)
+            Config.SteamCMDFolder = JsonConvert.DeserializeObject(Config.SteamCMDFolder)
+            Config.Backup.OutputPath = JsonConvert.DeserializeObject(Config.Backup.OutputPath)
+            Config.ServerBuild = JsonConvert.DeserializeObject(Config.ServerBuild)
         End Try
     End Sub
 

@@ -44,6 +44,13 @@ Public Class StartTests
         Assert.True(modConfig.Read())
         Assert.Equal("C:\Games\CYREZA ""Main"" Server", Config.InstallFolder)
         Assert.Equal("\\nas\backups\", Config.Backup.OutputPath)
+
+        ' A save that cannot write the file leaves the live paths as they were.
+        Using lock = File.Open("stna.dat", FileMode.Open, FileAccess.Read, FileShare.None)
+            modConfig.Write()
+        End Using
+        Assert.Equal("C:\Games\CYREZA ""Main"" Server", Config.InstallFolder)
+        Assert.Equal("\\nas\backups\", Config.Backup.OutputPath)
     End Sub
 
     <Fact>
