@@ -339,7 +339,7 @@ Public Class FrmPermissions
             Exit Sub
         End If
         If RadMessageBox.Show("Are you sure you want to delete this User Rank?  This action cannot be undone.", "Delete User Rank",
-                                 MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Exclamation) = DialogResult.OK Then
+                                 MessageBoxButtons.OKCancel, Telerik.WinControls.RadMessageIcon.Exclamation) = DialogResult.OK Then
             Perms.UserRanks.RemoveAt(currentUserRank)
 
             modPermissions.Write()
@@ -478,7 +478,7 @@ Public Class FrmPermissions
             Exit Sub
         End If
         If RadMessageBox.Show("Are you sure you want to delete this command group?  This action cannot be undone.", "Delete Command Group",
-                              MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Exclamation) = DialogResult.OK Then
+                              MessageBoxButtons.OKCancel, Telerik.WinControls.RadMessageIcon.Exclamation) = DialogResult.OK Then
 
             Perms.CommandGroups.RemoveAt(currentCommandGroup)
             modPermissions.Write()

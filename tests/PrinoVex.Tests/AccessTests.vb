@@ -74,6 +74,38 @@ Public Class AccessTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAUserRankOrACommandGroupCanBeCancelled()
+        InstallFolderWith("UserPermissions.json", PermissionsJson)
+        Dim captions As New List(Of String)
+
+        Using editor As New FrmPermissions()
+            editor.Show()
+            editor.btnUserRanksNew.PerformClick()
+            editor.btnCommandGroupsNew.PerformClick()
+            CancelNextMessageBox(captions)
+            editor.btnUserRanksDelete.PerformClick()
+            CancelNextMessageBox(captions)
+            editor.btnCommandGroupsDelete.PerformClick()
+        End Using
+
+        Assert.Equal({"Delete User Rank", "Delete Command Group"}, captions)
+        Assert.True(modPermissions.Read())
+        Assert.Equal(2, Perms.UserRanks.Count)
+        Assert.Equal(2, Perms.CommandGroups.Count)
+    End Sub
+
+    ' Clicks Cancel on the next message box, or OK where it offers no Cancel.
+    Private Shared Sub CancelNextMessageBox(captions As List(Of String))
+        OnNextForm(Function(f) f.GetType().Name = "MessageBoxForm",
+                   Sub(f)
+                       captions.Add(f.Text)
+                       Dim buttons = f.Controls.OfType(Of Button)()
+                       Dim button = If(buttons.FirstOrDefault(Function(b) b.Text = "Cancel"), buttons.First(Function(b) b.Text = "OK"))
+                       button.PerformClick()
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NewSystemRankKeepsTheDefaultsAndDeletingItShowsAdmin()
         InstallFolderWith("UserPermissions.json", PermissionsJson)
 
