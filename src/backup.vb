@@ -83,9 +83,10 @@ Module Backup
                             counter += 1
 
                             ' For names built as ServerName_timestamp.zip, the part after the
-                            ' first underscore is the timestamp. A name with no underscore throws
-                            ' here, and the Catch below reports it.
-                            Dim uniqueID = file.Name.Split("_"c)(1).Replace(".zip", "")
+                            ' server name's underscore is the timestamp, even when the name holds
+                            ' underscores of its own. A name with no underscore there throws here,
+                            ' and the Catch below reports it.
+                            Dim uniqueID = file.Name.Substring(ServerConfig.Connection.ServerName.Length).Split("_"c)(1).Replace(".zip", "")
                             ' Matches every top-level file carrying the same ID, including the zip
                             ' itself, so they are removed together.
                             Dim filePattern = $"*_{uniqueID}*.*"
@@ -121,7 +122,7 @@ Module Backup
                                                                        & folder.Name,
                                                                    FileIO.DeleteDirectoryOption.DeleteAllContents)
 
-                            Dim uniqueID = folder.Name.Split("_"c)(1).Replace(".zip", "")
+                            Dim uniqueID = folder.Name.Substring(ServerConfig.Connection.ServerName.Length).Split("_"c)(1).Replace(".zip", "")
                             Dim filePattern = $"*_{uniqueID}*.*"
                             Dim filesToDel = IO.Directory.GetFiles(modConfig.Config.Backup.OutputPath, filePattern,
                                                                    IO.SearchOption.TopDirectoryOnly).ToList()

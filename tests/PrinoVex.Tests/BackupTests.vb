@@ -12,7 +12,7 @@ Public Class BackupTests
         Dim result = Await Backup.Start()
 
         Assert.Equal("True", result("success"))
-        Dim zips = Directory.GetFiles(output, "NightWatch_*.zip").OrderBy(Function(f) f).ToArray()
+        Dim zips = Directory.GetFiles(output, "Night_Watch_*.zip").OrderBy(Function(f) f).ToArray()
         Assert.Equal(2, zips.Length)
         Assert.True(File.Exists(Path.Combine(output, "Harbour_20250101000000.zip")))
         Using zip = ZipFile.OpenRead(zips.Last())
@@ -28,24 +28,24 @@ Public Class BackupTests
         Dim result = Await Backup.Start()
 
         Assert.Equal("True", result("success"))
-        Dim folders = Directory.GetDirectories(output, "NightWatch_*").OrderBy(Function(f) f).ToArray()
-        Assert.Equal({"NightWatch_20260103000000", Path.GetFileName(folders.Last())}, folders.Select(Function(f) Path.GetFileName(f)))
+        Dim folders = Directory.GetDirectories(output, "Night_Watch_*").OrderBy(Function(f) f).ToArray()
+        Assert.Equal({"Night_Watch_20260103000000", Path.GetFileName(folders.Last())}, folders.Select(Function(f) Path.GetFileName(f)))
         Assert.True(Directory.Exists(Path.Combine(output, "Harbour_20250101000000")))
         Assert.True(File.Exists(Path.Combine(folders.Last(), "Config", "ServerConfig.txt")))
         Assert.True(File.Exists(Path.Combine(folders.Last(), ".cyreza-server.db")))
     End Function
 
-    ' An installed server named NightWatch with three old backups of its own and one of another
+    ' An installed server named Night_Watch with three old backups of its own and one of another
     ' server, set to keep two; returns the backup folder.
     Private Function ServerWithOldBackups(compress As Boolean, makeBackup As Action(Of String)) As String
         Dim folder = NewFolder()
         Dim install = Path.Combine(folder, "server")
         Directory.CreateDirectory(Path.Combine(install, "Config"))
-        File.WriteAllText(Path.Combine(install, "Config", "ServerConfig.txt"), "serverName=""NightWatch""")
+        File.WriteAllText(Path.Combine(install, "Config", "ServerConfig.txt"), "serverName=""Night_Watch""")
         File.WriteAllText(Path.Combine(install, ".cyreza-server.db"), "")
         Dim output = Path.Combine(folder, "backups")
         Directory.CreateDirectory(output)
-        For Each name In {"NightWatch_20260101000000", "NightWatch_20260102000000", "NightWatch_20260103000000", "Harbour_20250101000000"}
+        For Each name In {"Night_Watch_20260101000000", "Night_Watch_20260102000000", "Night_Watch_20260103000000", "Harbour_20250101000000"}
             makeBackup(Path.Combine(output, name))
             Threading.Thread.Sleep(20)
         Next
@@ -55,7 +55,7 @@ Public Class BackupTests
         Config.Backup.Compression = compress
         Config.Backup.DeleteOld = True
         Config.Backup.KeepAmount = 2
-        ServerConfig.Connection.ServerName = "NightWatch"
+        ServerConfig.Connection.ServerName = "Night_Watch"
         Return output
     End Function
 
