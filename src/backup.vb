@@ -196,10 +196,13 @@ Module Backup
             cParams.Add(backupDest, "destination")
             cParams.Add(tempPath, "source")
 
-            Await Backup.AsyncBackup(cParams)
+            Dim zipResult = Await Backup.AsyncBackup(cParams)
 
             ' now we cleanup our tempbackup.
             My.Computer.FileSystem.DeleteDirectory(tempPath, FileIO.DeleteDirectoryOption.DeleteAllContents)
+
+            ' A zip or copy that failed is reported as this backup's failure.
+            If Not CBool(zipResult("success")) Then Return zipResult
 
         Catch ex As Exception
 
@@ -277,9 +280,9 @@ Module Backup
             Catch ex As Exception
 
                 success = False
-                rData.Add("error_message", "Exception while deleting old backups!")
+                rData.Add("error_message", "Exception while writing the backup!")
                 rData.Add("error_detail", ex.Message)
-                GameLog("ERROR: Exception while deleting old backups!")
+                GameLog("ERROR: Exception while writing the backup!")
                 LogException(ex)
 
             End Try

@@ -60,15 +60,25 @@ Public Class BackupTests
     End Function
 
     <Fact>
-    Public Async Function BackupFailsWithoutItsDestinationFolder() As Task
-        Dim folder = NewFolder()
-        modConfig.Read()
-        Config.Backup.OutputPath = Path.Combine(folder, "missing")
+    Public Async Function BackupFailsWithoutItsDestinationFolderOrWhenItsZipIsNotWritten() As Task
+        Dim output = ServerWithOldBackups(True, Sub(name) File.WriteAllText(name & ".zip", ""))
+        Config.Backup.DeleteOld = False
+        Config.Backup.OutputPath = Path.Combine(output, "missing")
 
         Dim result = Await Backup.Start()
 
         Assert.Equal("False", result("success"))
         Assert.Equal("Unable to begin backup, invalid 'Destination Folder'.", result("error_message"))
+
+        ' A backup made in the same second as an earlier one finds that one's zip in its place.
+        Config.Backup.OutputPath = output
+        For seconds = 0 To 5
+            File.WriteAllText(Path.Combine(output, "Night_Watch_" & Date.Now.AddSeconds(seconds).ToString("yyyyMMddHHmmss") & ".zip"), "")
+        Next
+        Config.Backup.LastBackup = ""
+
+        Assert.False(Await Backup.BeginBackup(Nothing, Nothing))
+        Assert.Equal("", Config.Backup.LastBackup)
     End Function
 
     <Fact>
