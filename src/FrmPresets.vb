@@ -21,11 +21,9 @@ Public Class FrmPresets
         If lstPresets.SelectedIndex < 0 Then Exit Sub
         ClearPreset()
 
-        ' Matched by displayed name, so presets sharing a name always show the first one; First
-        ' throws if no name matches.
-        Dim sgl = (From p In Presets.Presets
-                  Where p.name = lstPresets.SelectedItem.Text
-                  Select p).First
+        ' The list holds the presets in file order, so its index is the preset's, even where names
+        ' repeat.
+        Dim sgl = Presets.Presets(lstPresets.SelectedIndex)
 
         txtPresetName.Text = sgl.name
         txtX.Text = sgl.preset.x

@@ -34,14 +34,17 @@ Module QM
     ''' </summary>
     Function GetServerInfo(Host As String, Port As UShort) As GameServer.ServerInfo
         Dim Server As Object = Nothing
+        Dim srv As GameServer.Server = Nothing
         Try
-            Dim srv As GameServer.Server = ServerQuery.GetServerInstance(EngineType.Source, Host, Port, False, 3000, 3000, 3, False)
+            srv = ServerQuery.GetServerInstance(EngineType.Source, Host, Port, False, 3000, 3000, 3, False)
             Server = srv.GetInfo(Nothing)
-            If srv IsNot Nothing Then srv.Dispose()
 
         Catch ex As Exception
             Call LogException(ex)
         End Try
+
+        ' Disposed after the Try so the connection is released even when GetInfo throws.
+        If srv IsNot Nothing Then srv.Dispose()
 
         Return Server
     End Function

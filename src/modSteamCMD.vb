@@ -33,7 +33,7 @@ Module modSteamCMD
     Friend Function Install(installFolder As String) As Boolean
         ' Reads the zip left in the temp folder by Download, so Install can also be run alone on
         ' an earlier download.
-        Dim archive = ArchiveFactory.Open(Path.GetTempPath & "\steamcmd.zip")
+        Using archive = ArchiveFactory.Open(Path.GetTempPath & "\steamcmd.zip")
         For Each entry In archive.Entries
             ' Folder entries are skipped because full-path extraction creates the folders each
             ' file needs.
@@ -47,7 +47,7 @@ Module modSteamCMD
                 entry.WriteToDirectory(installFolder, extractionOptions)
             End If
         Next
-        archive.Dispose()
+        End Using
 
         If Not File.Exists(installFolder & "\steamcmd.exe") Then
             MsgBox("Unable to locate file " & installFolder & "\steamcmd.exe, please try downloading it again.", MsgBoxStyle.Critical)

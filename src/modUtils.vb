@@ -91,7 +91,7 @@ Module modUtils
                 Try
                     IO.Directory.CreateDirectory(Application.StartupPath & "\logs\")
                 Catch exc As Exception
-                    Debug.WriteLine("Unable to create STNA\logs folder: " & ex.Message)
+                    Debug.WriteLine("Unable to create STNA\logs folder: " & exc.Message)
                 End Try
             End If
 
