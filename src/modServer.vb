@@ -124,10 +124,10 @@ Module modServer
 
         ' Only UnknownConfigs is cleared before parsing. ServerConfig is never reset, so a key
         ' that is missing from the file keeps the value from an earlier read, or the field default
-        ' if there was none. ConfriontedName keeps the file's own casing for writing back.
-        ' ConfrontNameLine is upper-cased so that matching ignores case: "DayCycleInMinutes" and
+        ' if there was none. ConfigName keeps the file's own casing for writing back.
+        ' ConfigNameUpper is upper-cased so that matching ignores case: "DayCycleInMinutes" and
         ' "daycycleinminutes" hit the same Case.
-        Dim ReadConfig() = IO.File.ReadAllLines(ServerConfigFile), ConfriontedName, ConfrontNameLine As String, ConfrontedValue As String
+        Dim ReadConfig() = IO.File.ReadAllLines(ServerConfigFile), ConfigName, ConfigNameUpper As String, ConfigValue As String
 
         For Each ConfigLine In ReadConfig
             ' The check runs on the raw line, so "///" section headers are skipped as well. A
@@ -135,278 +135,278 @@ Module modServer
             If Not ConfigLine.StartsWith("//") Then
                 ' A line with no "=", like an empty one, holds no setting and is skipped.
                 If ConfigLine.Contains("=") Then
-                    ConfriontedName = ConfigLine.Split("=")(0).Trim
-                    ConfrontNameLine = ConfigLine.Split("=")(0).ToUpper.Trim
+                    ConfigName = ConfigLine.Split("=")(0).Trim
+                    ConfigNameUpper = ConfigLine.Split("=")(0).ToUpper.Trim
                     ' Everything after the first "=" is the value, so "a=b=c" stores "b=c".
-                    ConfrontedValue = ConfigLine.Substring(ConfigLine.IndexOf("="c) + 1).Trim
+                    ConfigValue = ConfigLine.Substring(ConfigLine.IndexOf("="c) + 1).Trim
                     ' The CBool, CInt and CShort conversions below throw on text they cannot
                     ' parse. CShort also throws outside -32768 to 32767. One bad value therefore
                     ' ends the read partway, with the fields before it already assigned.
-                    Select Case ConfrontNameLine
+                    Select Case ConfigNameUpper
 
                         'Time & Weather
                         Case "PROGRESSTIME"
                             ' CBool accepts "True" or "False" in any case, and it also accepts
                             ' numbers, with 0 as False and anything else as True.
-                            ServerConfig.TimeAndWeather.ProgressTime = CBool(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.ProgressTime = CBool(ConfigValue)
                         Case "DAYCYCLEINMINUTES"
-                            ServerConfig.TimeAndWeather.DayCycleInMinutes = CInt(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.DayCycleInMinutes = CInt(ConfigValue)
                         Case "TIMEPERSISTENCE"
-                            ServerConfig.TimeAndWeather.TimePersistence = CBool(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.TimePersistence = CBool(ConfigValue)
                         Case "STARTINGHOUR"
-                            ServerConfig.TimeAndWeather.StartingHour = CShort(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.StartingHour = CShort(ConfigValue)
                         Case "STARTINGMONTH"
-                            ServerConfig.TimeAndWeather.StartingMonth = CShort(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.StartingMonth = CShort(ConfigValue)
                         Case "STARTINGWEATHER"
-                            ServerConfig.TimeAndWeather.StartingWeather = CInt(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.StartingWeather = CInt(ConfigValue)
                         Case "RANDOMWEATHER"
-                            ServerConfig.TimeAndWeather.RandomWeather = CBool(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.RandomWeather = CBool(ConfigValue)
                         Case "MOONPOSITION"
-                            ServerConfig.TimeAndWeather.MoonPosition = CShort(ConfrontedValue)
+                            ServerConfig.TimeAndWeather.MoonPosition = CShort(ConfigValue)
 
                         'Loot
                         Case "LOOTSPAWNRATE"
-                            ServerConfig.Loot.LootSpawnRate = CInt(ConfrontedValue)
+                            ServerConfig.Loot.LootSpawnRate = CInt(ConfigValue)
                         Case "LOOTRESPAWN"
-                            ServerConfig.Loot.Respawning = CBool(ConfrontedValue)
+                            ServerConfig.Loot.Respawning = CBool(ConfigValue)
                         Case "LOOTSPAWNFREQUENCY"
-                            ServerConfig.Loot.RespawnFrequency = CShort(ConfrontedValue)
+                            ServerConfig.Loot.RespawnFrequency = CShort(ConfigValue)
                         Case "LOOTSPAWNCONDITION"
-                            ServerConfig.Loot.SpawnCondition = CShort(ConfrontedValue)
+                            ServerConfig.Loot.SpawnCondition = CShort(ConfigValue)
                         Case "STARTINGCOMPONENTSAMOUNT"
-                            ServerConfig.Loot.StartingComponentsAmount = CInt(ConfrontedValue)
+                            ServerConfig.Loot.StartingComponentsAmount = CInt(ConfigValue)
                         Case "LOOTTYPEINCONTAINERS"
-                            ServerConfig.Loot.LootTypeInContainers = ConfrontedValue
+                            ServerConfig.Loot.LootTypeInContainers = ConfigValue
                         Case "CONTAINERLOOT"
-                            ServerConfig.Loot.ContainerLoot = CInt(ConfrontedValue)
+                            ServerConfig.Loot.ContainerLoot = CInt(ConfigValue)
                         Case "INITIALFUELAMOUNT"
-                            ServerConfig.Loot.InitialFuelAmount = CShort(ConfrontedValue)
+                            ServerConfig.Loot.InitialFuelAmount = CShort(ConfigValue)
                         Case "FUELEFFICIENCY"
-                            ServerConfig.Loot.FuelEfficiency = CShort(ConfrontedValue)
+                            ServerConfig.Loot.FuelEfficiency = CShort(ConfigValue)
                         Case "FOODSPOILAGE"
-                            ServerConfig.Loot.FoodSpoilage = CBool(ConfrontedValue)
+                            ServerConfig.Loot.FoodSpoilage = CBool(ConfigValue)
                         Case "LOCKSHARING"
-                            ServerConfig.Loot.LockSharing = CBool(ConfrontedValue)
+                            ServerConfig.Loot.LockSharing = CBool(ConfigValue)
                         Case "ALLOWITEMOWNERSHIP"
-                            ServerConfig.Loot.AllowItemOwnership = CBool(ConfrontedValue)
+                            ServerConfig.Loot.AllowItemOwnership = CBool(ConfigValue)
                         Case "ITEMDECAYSYSTEM"
-                            ServerConfig.Loot.ItemDecaySystem = CBool(ConfrontedValue)
+                            ServerConfig.Loot.ItemDecaySystem = CBool(ConfigValue)
                         Case "GLOBALITEMDECAYSYSTEM"
-                            ServerConfig.Loot.GlobalItemDecaySystem = CBool(ConfrontedValue)
+                            ServerConfig.Loot.GlobalItemDecaySystem = CBool(ConfigValue)
 
                         'Vehicles
                         Case "VEHICLESPAWNRATE"
-                            ServerConfig.Vehicles.VehicleSpawnRate = CInt(ConfrontedValue)
+                            ServerConfig.Vehicles.VehicleSpawnRate = CInt(ConfigValue)
                         Case "VEHICLERESPAWN"
-                            ServerConfig.Vehicles.Respawning = CBool(ConfrontedValue)
+                            ServerConfig.Vehicles.Respawning = CBool(ConfigValue)
                         Case "VEHICLESPAWNFREQUENCY"
-                            ServerConfig.Vehicles.RespawnFrequency = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.RespawnFrequency = CShort(ConfigValue)
                         Case "VEHICLESPAWNCONDITION"
-                            ServerConfig.Vehicles.SpawnCondition = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.SpawnCondition = CShort(ConfigValue)
                         Case "VEHICLEDAMAGERATE"
-                            ServerConfig.Vehicles.DamageRate = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.DamageRate = CShort(ConfigValue)
                         Case "VEHICLELOCKEDCHANCE"
-                            ServerConfig.Vehicles.LockedChance = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.LockedChance = CShort(ConfigValue)
                         Case "VEHICLESTARTINGCOMPONENTSAMOUNT"
-                            ServerConfig.Vehicles.StartingComponents = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.StartingComponents = CShort(ConfigValue)
                         Case "VEHICLESTARTINGFUELAMOUNT"
-                            ServerConfig.Vehicles.InitialFuelAmount = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.InitialFuelAmount = CShort(ConfigValue)
                         Case "CARALARMFREQUENCY"
-                            ServerConfig.Vehicles.CarAlarmFrequency = CShort(ConfrontedValue)
+                            ServerConfig.Vehicles.CarAlarmFrequency = CShort(ConfigValue)
                         Case "PLAYERCRASHDAMAGE"
-                            ServerConfig.Vehicles.PlayerCrashDamage = CBool(ConfrontedValue)
+                            ServerConfig.Vehicles.PlayerCrashDamage = CBool(ConfigValue)
                         Case "VEHICLEALARMS"
-                            ServerConfig.Vehicles.CarAlarms = CBool(ConfrontedValue)
+                            ServerConfig.Vehicles.CarAlarms = CBool(ConfigValue)
 
                         'Zombies
                         Case "ZOMBIEAMOUNT"
-                            ServerConfig.Zombies.ZombieAmount = CInt(ConfrontedValue)
+                            ServerConfig.Zombies.ZombieAmount = CInt(ConfigValue)
                         Case "ZOMBIESTRUCTURERESPAWNRATE"
-                            ServerConfig.Zombies.StructureRespawnRate = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.StructureRespawnRate = CShort(ConfigValue)
                         Case "ZOMBIEMINHEALTH"
-                            ServerConfig.Zombies.HealthMin = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.HealthMin = CShort(ConfigValue)
                         Case "ZOMBIEMAXHEALTH"
-                            ServerConfig.Zombies.HealthMax = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.HealthMax = CShort(ConfigValue)
                         Case "ZOMBIESTRENGTH"
-                            ServerConfig.Zombies.Strength = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.Strength = CShort(ConfigValue)
                         Case "ZOMBIEVISION"
-                            ServerConfig.Zombies.Vision = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.Vision = CShort(ConfigValue)
                         Case "ZOMBIEHEARING"
-                            ServerConfig.Zombies.Hearing = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.Hearing = CShort(ConfigValue)
                         Case "ZOMBIEFORTIFICATIONATTACKDAMAGE"
-                            ServerConfig.Zombies.FortificationAttackDamage = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.FortificationAttackDamage = CShort(ConfigValue)
                         Case "ZOMBIECLIMBING"
-                            ServerConfig.Zombies.FenceClimbing = CBool(ConfrontedValue)
+                            ServerConfig.Zombies.FenceClimbing = CBool(ConfigValue)
                         Case "ZOMBIEDISTRIBUTION"
-                            ServerConfig.Zombies.ZombieDistribution = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.ZombieDistribution = CShort(ConfigValue)
                         Case "ZOMBIEHEADSHOTSONLY"
-                            ServerConfig.Zombies.HeadshotsOnly = CBool(ConfrontedValue)
+                            ServerConfig.Zombies.HeadshotsOnly = CBool(ConfigValue)
                         Case "ZOMBIEDAYRUNNERFREQUENCY"
-                            ServerConfig.Zombies.DayRunnerChance = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.DayRunnerChance = CShort(ConfigValue)
                         Case "ZOMBIENIGHTRUNNERFREQUENCY"
-                            ServerConfig.Zombies.NightRunnerChance = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.NightRunnerChance = CShort(ConfigValue)
                         Case "ZOMBIERUNNERSPEEDDAY"
-                            ServerConfig.Zombies.DayRunnerSpeed = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.DayRunnerSpeed = CShort(ConfigValue)
                         Case "ZOMBIERUNNERSPEEDNIGHT"
-                            ServerConfig.Zombies.NightRunnerSpeed = CShort(ConfrontedValue)
+                            ServerConfig.Zombies.NightRunnerSpeed = CShort(ConfigValue)
 
                         'Hordes
                         Case "HORDESENABLED"
-                            ServerConfig.Hordes.Enabled = CBool(ConfrontedValue)
+                            ServerConfig.Hordes.Enabled = CBool(ConfigValue)
                         Case "HORDEDIFFICULTY"
-                            ServerConfig.Hordes.HordeDifficulty = CInt(ConfrontedValue)
+                            ServerConfig.Hordes.HordeDifficulty = CInt(ConfigValue)
                         Case "HORDEFREQUENCY"
-                            ServerConfig.Hordes.Frequency = CInt(ConfrontedValue)
+                            ServerConfig.Hordes.Frequency = CInt(ConfigValue)
                         Case "HORDESYNCNIGHTS"
-                            ServerConfig.Hordes.SynchronizeHordeNights = CBool(ConfrontedValue)
+                            ServerConfig.Hordes.SynchronizeHordeNights = CBool(ConfigValue)
                         Case "HORDESTARTSYNC"
-                            ServerConfig.Hordes.SynchronizeHordeStartHour = CBool(ConfrontedValue)
+                            ServerConfig.Hordes.SynchronizeHordeStartHour = CBool(ConfigValue)
                         Case "HORDEAVOIDANCEALLOWED"
-                            ServerConfig.Hordes.AllowHordeAvoidance = CBool(ConfrontedValue)
+                            ServerConfig.Hordes.AllowHordeAvoidance = CBool(ConfigValue)
                         Case "HORDENIGHTOVERRIDE"
-                            ServerConfig.Hordes.HordeNightOverride = CShort(ConfrontedValue)
+                            ServerConfig.Hordes.HordeNightOverride = CShort(ConfigValue)
 
                         'Animals
                         Case "CHICKENAMOUNT"
-                            ServerConfig.Animals.ChickenAmount = CShort(ConfrontedValue)
+                            ServerConfig.Animals.ChickenAmount = CShort(ConfigValue)
                         Case "STAGAMOUNT"
-                            ServerConfig.Animals.DeerAmount = CShort(ConfrontedValue)
+                            ServerConfig.Animals.DeerAmount = CShort(ConfigValue)
                         Case "FOXAMOUNT"
-                            ServerConfig.Animals.FoxAmount = CShort(ConfrontedValue)
+                            ServerConfig.Animals.FoxAmount = CShort(ConfigValue)
 
                         'Player
                         Case "PLAYERINITIALSPAWNLOCATION"
-                            ServerConfig.Player.InitialSpawnLocation = CShort(ConfrontedValue)
+                            ServerConfig.Player.InitialSpawnLocation = CShort(ConfigValue)
                         Case "PLAYERPERMADEATH"
-                            ServerConfig.Player.PermaDeath = CShort(ConfrontedValue)
+                            ServerConfig.Player.PermaDeath = CShort(ConfigValue)
                         Case "PLAYERRESPAWNLOCATION"
-                            ServerConfig.Player.RespawnLocation = CShort(ConfrontedValue)
+                            ServerConfig.Player.RespawnLocation = CShort(ConfigValue)
                         Case "PLAYERSLEEPINGBAGRESPAWN"
-                            ServerConfig.Player.SleepingBagRespawning = CBool(ConfrontedValue)
+                            ServerConfig.Player.SleepingBagRespawning = CBool(ConfigValue)
                         Case "PLAYERITEMSONDEATH"
-                            ServerConfig.Player.ItemsOnDeath = CShort(ConfrontedValue)
+                            ServerConfig.Player.ItemsOnDeath = CShort(ConfigValue)
                         Case "PLAYERNUTRITION"
-                            ServerConfig.Player.PlayerNutrition = CBool(ConfrontedValue)
+                            ServerConfig.Player.PlayerNutrition = CBool(ConfigValue)
                         Case "PLAYERNUTRITIONDIFFICULTY"
-                            ServerConfig.Player.NutritionDifficulty = CShort(ConfrontedValue)
+                            ServerConfig.Player.NutritionDifficulty = CShort(ConfigValue)
                         Case "PLAYERSTAMINADRAINRATE"
-                            ServerConfig.Player.StaminaDrain = CShort(ConfrontedValue)
+                            ServerConfig.Player.StaminaDrain = CShort(ConfigValue)
                         Case "PLAYERSTAMINARECOVERYRATE"
-                            ServerConfig.Player.StaminaRecovery = CShort(ConfrontedValue)
+                            ServerConfig.Player.StaminaRecovery = CShort(ConfigValue)
                         Case "PLAYERSTAMINAMODE"
-                            ServerConfig.Player.StaminaModel = CShort(ConfrontedValue)
+                            ServerConfig.Player.StaminaModel = CShort(ConfigValue)
                         Case "PLAYERSTARTINGOVERALLHEALTH"
-                            ServerConfig.Player.StartingOverallHealth = CShort(ConfrontedValue)
+                            ServerConfig.Player.StartingOverallHealth = CShort(ConfigValue)
                         Case "PLAYERSTARTINGHEALTH"
-                            ServerConfig.Player.StartingHealth = CInt(ConfrontedValue)
+                            ServerConfig.Player.StartingHealth = CInt(ConfigValue)
                         Case "PLAYERSTARTINGHYDRATION"
-                            ServerConfig.Player.StartingHydration = CInt(ConfrontedValue)
+                            ServerConfig.Player.StartingHydration = CInt(ConfigValue)
                         Case "PLAYERSTARTINGCALS"
-                            ServerConfig.Player.StartingCalories = CInt(ConfrontedValue)
+                            ServerConfig.Player.StartingCalories = CInt(ConfigValue)
                         Case "PLAYERSTARTINGSICKNESS"
-                            ServerConfig.Player.StartingSickness = CShort(ConfrontedValue)
+                            ServerConfig.Player.StartingSickness = CShort(ConfigValue)
                         Case "PLAYERSTARTINGMENTALHEALTH"
-                            ServerConfig.Player.StartingMentalState = CShort(ConfrontedValue)
+                            ServerConfig.Player.StartingMentalState = CShort(ConfigValue)
                         Case "PLAYERLOGOFFNEARZOMBIES"
-                            ServerConfig.Player.LogOffNearZombies = CBool(ConfrontedValue)
+                            ServerConfig.Player.LogOffNearZombies = CBool(ConfigValue)
                         Case "PLAYERSTARTINGITEMS"
                             ' Replace removes every quote in the value, not just the outer pair.
-                            ServerConfig.Player.PlayerStartingItems = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Player.PlayerStartingItems = ConfigValue.Replace("""", "")
 
                         'Fortifications
                         Case "FORTIFICATIONSTARTINGSTRENGTH"
-                            ServerConfig.Fortifications.StartingStrength = CInt(ConfrontedValue)
+                            ServerConfig.Fortifications.StartingStrength = CInt(ConfigValue)
 
                         'Misc
                         Case "ELECTRICITYSHUTOFF"
-                            ServerConfig.Misc.ElectricityShutoffAfterTime = CShort(ConfrontedValue)
+                            ServerConfig.Misc.ElectricityShutoffAfterTime = CShort(ConfigValue)
                         Case "WATERSHUTOFF"
-                            ServerConfig.Misc.WaterShutoffAfterTime = CShort(ConfrontedValue)
+                            ServerConfig.Misc.WaterShutoffAfterTime = CShort(ConfigValue)
                         Case "HOUSEHOLDALARMS"
-                            ServerConfig.Misc.HouseAlarms = CShort(ConfrontedValue)
+                            ServerConfig.Misc.HouseAlarms = CShort(ConfigValue)
                         Case "LOCKEDHOUSEFREQUENCY"
-                            ServerConfig.Misc.LockedHouseFrequency = CShort(ConfrontedValue)
+                            ServerConfig.Misc.LockedHouseFrequency = CShort(ConfigValue)
                         Case "FOODGROWRATE"
-                            ServerConfig.Misc.FoodGrowRate = CShort(ConfrontedValue)
+                            ServerConfig.Misc.FoodGrowRate = CShort(ConfigValue)
                         Case "SLEEPALLOWED"
-                            ServerConfig.Misc.SleepAllowed = CBool(ConfrontedValue)
+                            ServerConfig.Misc.SleepAllowed = CBool(ConfigValue)
                         Case "SLEEPNEEDED"
-                            ServerConfig.Misc.SleepNeeded = CBool(ConfrontedValue)
+                            ServerConfig.Misc.SleepNeeded = CBool(ConfigValue)
                         Case "ENVIRONMENTDECAY"
-                            ServerConfig.Misc.EnvironmentDecay = CShort(ConfrontedValue)
+                            ServerConfig.Misc.EnvironmentDecay = CShort(ConfigValue)
                         Case "ENVIRONMENTDECAYRATE"
-                            ServerConfig.Misc.EnvironmentDecayRate = CShort(ConfrontedValue)
+                            ServerConfig.Misc.EnvironmentDecayRate = CShort(ConfigValue)
                         Case "TUTORIALBEHAVIOUR"
-                            ServerConfig.Misc.TutorialBehaviour = CShort(ConfrontedValue)
+                            ServerConfig.Misc.TutorialBehaviour = CShort(ConfigValue)
                         Case "NEWLIFEMESSAGE"
-                            ServerConfig.Misc.NewLifeMessage = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Misc.NewLifeMessage = ConfigValue.Replace("""", "")
                         Case "WEAPONWEAR"
-                            ServerConfig.Misc.WeaponWear = CShort(ConfrontedValue)
+                            ServerConfig.Misc.WeaponWear = CShort(ConfigValue)
                         Case "ALLOWMAPUSAGE"
-                            ServerConfig.Misc.AllowMap = CBool(ConfrontedValue)
+                            ServerConfig.Misc.AllowMap = CBool(ConfigValue)
                         Case "REQUIREMAPITEM"
-                            ServerConfig.Misc.RequireMapItem = CBool(ConfrontedValue)
+                            ServerConfig.Misc.RequireMapItem = CBool(ConfigValue)
                         Case "REQUIRECOMPASSITEM"
-                            ServerConfig.Misc.RequireCompassItem = CBool(ConfrontedValue)
+                            ServerConfig.Misc.RequireCompassItem = CBool(ConfigValue)
 
                         'Multiplayer
                         Case "ALLOWMULTIPLAYER"
-                            ServerConfig.Multiplayer.AllowMultiplayer = CBool(ConfrontedValue)
+                            ServerConfig.Multiplayer.AllowMultiplayer = CBool(ConfigValue)
                         Case "WELCOMEMESSAGE"
-                            ServerConfig.Multiplayer.WelcomeMessage = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Multiplayer.WelcomeMessage = ConfigValue.Replace("""", "")
                         Case "RECURRINGWELCOMEMESSAGE"
-                            ServerConfig.Multiplayer.RecurringWelcomeMessage = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Multiplayer.RecurringWelcomeMessage = ConfigValue.Replace("""", "")
                         Case "SHOWLOGINMESSAGES"
-                            ServerConfig.Multiplayer.ShowLoginMessages = CBool(ConfrontedValue)
+                            ServerConfig.Multiplayer.ShowLoginMessages = CBool(ConfigValue)
                         Case "SHOWDEATHMESSAGES"
-                            ServerConfig.Multiplayer.ShowDeathMessages = CBool(ConfrontedValue)
+                            ServerConfig.Multiplayer.ShowDeathMessages = CBool(ConfigValue)
                         Case "PVPDISABLED"
-                            ServerConfig.Multiplayer.PvpDisabled = CBool(ConfrontedValue)
+                            ServerConfig.Multiplayer.PvpDisabled = CBool(ConfigValue)
                         Case "SAFETYSYSTEMENABLED"
-                            ServerConfig.Multiplayer.SafetySystem = CBool(ConfrontedValue)
+                            ServerConfig.Multiplayer.SafetySystem = CBool(ConfigValue)
                         Case "SELFDEFENCEENABLED"
-                            ServerConfig.Multiplayer.SelfDefenseSystem = CBool(ConfrontedValue)
+                            ServerConfig.Multiplayer.SelfDefenseSystem = CBool(ConfigValue)
                         Case "MENTALHEALTHPENALTIES"
-                            ServerConfig.Multiplayer.MentalHealthPenalties = CShort(ConfrontedValue)
+                            ServerConfig.Multiplayer.MentalHealthPenalties = CShort(ConfigValue)
                         Case "PVPDAMAGEREDUCTION"
-                            ServerConfig.Multiplayer.PVPDamageReduction = CShort(ConfrontedValue)
+                            ServerConfig.Multiplayer.PVPDamageReduction = CShort(ConfigValue)
                         Case "CHATDISTANCE"
-                            ServerConfig.Multiplayer.Chat = CShort(ConfrontedValue)
+                            ServerConfig.Multiplayer.Chat = CShort(ConfigValue)
                         Case "NAMETAGDISTANCE"
-                            ServerConfig.Multiplayer.NameTagDistance = CInt(ConfrontedValue)
+                            ServerConfig.Multiplayer.NameTagDistance = CInt(ConfigValue)
                         Case "MAXCONNECTIONS"
-                            ServerConfig.Multiplayer.MaxConnections = CShort(ConfrontedValue)
+                            ServerConfig.Multiplayer.MaxConnections = CShort(ConfigValue)
 
                         'Connection
                         Case "SERVERNAME"
-                            ServerConfig.Connection.ServerName = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Connection.ServerName = ConfigValue.Replace("""", "")
                         Case "SERVERPASSWORD"
-                            ServerConfig.Connection.ServerPassword = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Connection.ServerPassword = ConfigValue.Replace("""", "")
                         Case "USESTEAMRELAYS"
-                            ServerConfig.Connection.UseSteamRelays = CBool(ConfrontedValue)
+                            ServerConfig.Connection.UseSteamRelays = CBool(ConfigValue)
                         Case "USEUPNP"
-                            ServerConfig.Connection.UseUpnp = CBool(ConfrontedValue)
+                            ServerConfig.Connection.UseUpnp = CBool(ConfigValue)
                         Case "SERVERIP"
-                            ServerConfig.Connection.ServerIP = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Connection.ServerIP = ConfigValue.Replace("""", "")
                         Case "SERVERPORT"
                             ' Ports stay as strings here. QueryServer converts QueryPort with
                             ' CUShort at query time.
-                            ServerConfig.Connection.ServerPort = ConfrontedValue
+                            ServerConfig.Connection.ServerPort = ConfigValue
                         Case "SHOWINPUBLICLOBBY"
-                            ServerConfig.Connection.ShowInPublicLobby = CBool(ConfrontedValue)
+                            ServerConfig.Connection.ShowInPublicLobby = CBool(ConfigValue)
                         Case "QUERYPORT"
-                            ServerConfig.Connection.QueryPort = ConfrontedValue
+                            ServerConfig.Connection.QueryPort = ConfigValue
                         Case "WORLDNAME"
-                            ServerConfig.Connection.WorldName = ConfrontedValue
+                            ServerConfig.Connection.WorldName = ConfigValue
                         Case "SERVEROWNER"
-                            ServerConfig.Connection.ServerOwner = ConfrontedValue.Replace("""", "")
+                            ServerConfig.Connection.ServerOwner = ConfigValue.Replace("""", "")
 
                         Case Else 'unrecognised config, catch everything else so that we dont remove unknown configs on our next file write
                             ' Keys keep their original casing and values are trimmed, so "myKey =
                             ' 5" is written back as "myKey=5". Add throws on a key already
                             ' present, so an unknown key listed twice with the same casing stops
                             ' the read.
-                            UnknownConfigs.Add(ConfriontedName, ConfrontedValue)
+                            UnknownConfigs.Add(ConfigName, ConfigValue)
 
                     End Select
                 End If
