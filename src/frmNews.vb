@@ -63,7 +63,6 @@ Public Class frmNews
             Dim objReader As New System.IO.StreamReader(objStream)
             Dim sRSS As String = objReader.ReadToEnd
 
-            Dim SUCCESS_FLAG As Boolean = False
             ' XML documents parse RSS
             If DirectCast(objResponse, System.Net.HttpWebResponse).StatusCode = System.Net.HttpStatusCode.OK Then
                 Dim XMLDoc As New System.Xml.XmlDocument
@@ -74,23 +73,23 @@ Public Class frmNews
 
                         For Each xnItem As System.Xml.XmlNode In XMLNode
                             If xnItem.Name = "title" Then
-                                NewsItem.Title = CStr(xnItem.InnerText)
+                                NewsItem.Title = xnItem.InnerText
                             End If
 
                             If xnItem.Name = "description" Then
-                                NewsItem.Desc = CStr(xnItem.InnerText)
+                                NewsItem.Desc = xnItem.InnerText
                             End If
 
                             If xnItem.Name = "author" Then
-                                NewsItem.Author = CStr(xnItem.InnerText)
+                                NewsItem.Author = xnItem.InnerText
                             End If
 
                             If xnItem.Name = "link" Then
-                                NewsItem.Link = CStr(xnItem.InnerText)
+                                NewsItem.Link = xnItem.InnerText
                             End If
 
                             If xnItem.Name = "pubDate" Then
-                                NewsItem.PubDate = CStr(xnItem.InnerText)
+                                NewsItem.PubDate = xnItem.InnerText
                             End If
                         Next
 

@@ -48,7 +48,6 @@ Module modUtils
     End Sub
 
     Friend Sub GameLog(Content As String, Optional showWindow As Boolean = False, Optional errorObject As Exception = Nothing)
-        Dim datecode As String = DateTime.UtcNow.ToLocalTime.ToString
         WriteToLogFile(Content)
         If showWindow = True Then
             MsgBox(Content)
