@@ -81,10 +81,7 @@ Public Class FrmPermissions
     'PERMISSIONS
     Private Sub PopulatePermList()
         ' Work on a copy so that appending group entries and sorting never change permListDefault.
-        Dim tempArray(permListDefault.Count - 1) As String
-        permListDefault.CopyTo(tempArray)
-
-        permList = tempArray.ToList
+        permList = permListDefault.ToList
 
         For Each group As CommandGroup_ In Perms.CommandGroups
             ' Each command group is also offered as a permission, e.g. a group named Mods becomes
@@ -388,17 +385,13 @@ Public Class FrmPermissions
         'Save Data to Nodes
         If currentUserRank < 0 Then : Exit Sub : End If
 
-        ' The value is written back to the list at the end. That keeps the save correct whether
-        ' UserRank_ is a structure (a copy) or a class (a reference).
-        Dim tempUserRank = Perms.UserRanks(currentUserRank)
-        tempUserRank.Index = txtUserRankIndex.Text
-        tempUserRank.Rank = txtUserRankName.Text
-        tempUserRank.ChatPrefix = txtUserRankChatPrefix.Text
+        Dim userRank = Perms.UserRanks(currentUserRank)
+        userRank.Index = txtUserRankIndex.Text
+        userRank.Rank = txtUserRankName.Text
+        userRank.ChatPrefix = txtUserRankChatPrefix.Text
         ' User-rank colours are stored in lower case, e.g. "Dark Red" becomes "dark red".
         ' System-rank colours keep the case shown.
-        tempUserRank.PrefixColour = cmbUserRankPrefixColor.Text.ToLower
-
-        Perms.UserRanks(currentUserRank) = tempUserRank
+        userRank.PrefixColour = cmbUserRankPrefixColor.Text.ToLower
 
         modPermissions.Write()
         modPermissions.Read()
@@ -522,11 +515,7 @@ Public Class FrmPermissions
         'Save Data to Nodes
         If currentCommandGroup < 0 Then : Exit Sub : End If
 
-        ' Written back below for the same reason as in SaveUserRank.
-        Dim tempCommandGroup = Perms.CommandGroups(currentCommandGroup)
-        tempCommandGroup.GroupName = txtCommandGroupName.Text
-
-        Perms.CommandGroups(currentCommandGroup) = tempCommandGroup
+        Perms.CommandGroups(currentCommandGroup).GroupName = txtCommandGroupName.Text
 
         modPermissions.Write()
         modPermissions.Read()
