@@ -23,12 +23,12 @@ Public Class FrmPresets
 
         ' The list holds the presets in file order, so its index is the preset's, even where names
         ' repeat.
-        Dim sgl = Presets.Presets(lstPresets.SelectedIndex)
+        Dim selectedPreset = Presets.Presets(lstPresets.SelectedIndex)
 
-        txtPresetName.Text = sgl.name
-        txtX.Text = sgl.preset.x
-        txtY.Text = sgl.preset.y
-        txtZ.Text = sgl.preset.z
+        txtPresetName.Text = selectedPreset.name
+        txtX.Text = selectedPreset.preset.x
+        txtY.Text = selectedPreset.preset.y
+        txtZ.Text = selectedPreset.preset.z
 
     End Sub
 

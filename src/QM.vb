@@ -33,11 +33,11 @@ Module QM
     ''' Returns Nothing when the query fails; the error is logged, not thrown.
     ''' </summary>
     Function GetServerInfo(Host As String, Port As UShort) As GameServer.ServerInfo
-        Dim Server As Object = Nothing
+        Dim Info As GameServer.ServerInfo = Nothing
         Dim srv As GameServer.Server = Nothing
         Try
             srv = ServerQuery.GetServerInstance(EngineType.Source, Host, Port, False, 3000, 3000, 3, False)
-            Server = srv.GetInfo(Nothing)
+            Info = srv.GetInfo(Nothing)
 
         Catch ex As Exception
             Call LogException(ex)
@@ -46,7 +46,7 @@ Module QM
         ' Disposed after the Try so the connection is released even when GetInfo throws.
         If srv IsNot Nothing Then srv.Dispose()
 
-        Return Server
+        Return Info
     End Function
 
 End Module
