@@ -4,10 +4,6 @@ Imports QueryMaster.GameServer
 
 Module modSteamQuery
 
-    Friend Sub SurroundingSub()
-        Dim t = 1
-    End Sub
-
     Friend Function GetPlayers(Host As String, Port As UShort) As QueryMasterCollection(Of PlayerInfo)
         ' Host and Port are passed on unchanged; the result is returned as is.
         Return QM.GetPlayers(Host, Port)
