@@ -528,9 +528,9 @@ Public Class FrmPermissions
     Private Sub lstvUserPerms_SelectedItemChanged(sender As Object, e As Telerik.WinControls.UI.ListViewItemEventArgs) Handles lstvUserPerms.SelectedItemChanged
         If IsNothing(e.Item) Then : Exit Sub : End If
         If e.Item.CheckState = ToggleState.On Then
-            Perms.UserRanks(currentUserRank).Permissions.Add(e.Item.Text.ToString)
+            Perms.UserRanks(currentUserRank).Permissions.Add(e.Item.Text)
         Else
-            Perms.UserRanks(currentUserRank).Permissions.Remove(e.Item.Text.ToString)
+            Perms.UserRanks(currentUserRank).Permissions.Remove(e.Item.Text)
         End If
 
     End Sub
@@ -539,9 +539,9 @@ Public Class FrmPermissions
         If IsNothing(e.Item) Then : Exit Sub : End If
 
         If e.Item.CheckState = ToggleState.On Then
-            Perms.CommandGroups(currentCommandGroup).Permissions.Add(e.Item.Text.ToString)
+            Perms.CommandGroups(currentCommandGroup).Permissions.Add(e.Item.Text)
         Else
-            Perms.CommandGroups(currentCommandGroup).Permissions.Remove(e.Item.Text.ToString)
+            Perms.CommandGroups(currentCommandGroup).Permissions.Remove(e.Item.Text)
         End If
 
     End Sub
